@@ -6,7 +6,7 @@ Public Class Form1
     Private Sub cal()
         Dim incomew, incomeb, incomec, incomeo, totalincome, creditcard As Double
         Dim studentloan, autoloan, mortgage, childsupport, otherdebt, totaldebt As Double
-        Dim ratio As Integer
+        Dim ratio As Double
 
         ' Val reads only the leading number and returns 0 for empty text, so a blank box counts as
         ' zero and "12.5.3" reads as 12.5.
@@ -27,9 +27,9 @@ Public Class Form1
 
         ' With no income the ratio stays at 0, which shows the green advice.
         If totalincome <> 0 Then
-            ' Assigning to an Integer rounds to the nearest whole percent, and exact halves go to
+            ' Math.Round rounds to the nearest whole percent, and exact halves go to
             ' the even number: 1000 / 2800 = 35.71 gives 36, and 36.5 gives 36.
-            ratio = (totaldebt / totalincome) * 100
+            ratio = Math.Round((totaldebt / totalincome) * 100)
         End If
 
         txtTotalIn.Text = "$" & totalincome & "/month"

@@ -51,6 +51,9 @@ Public Class Form1Tests
         Assert.Equal("50%", Box("txtRatio").Text)
         Assert.StartsWith("50% or more", Advice().Text)
         Assert.Equal(Color.Red, Advice().ForeColor)
+        ' A tiny income still being typed gives a ratio past the Integer range.
+        Type("txtWages", "0.00001")
+        Assert.Equal("10000000000%", Box("txtRatio").Text)
     End Sub
 
     <Theory>
