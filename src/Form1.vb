@@ -94,10 +94,9 @@ Public Class Form1
     End Sub
 
     Private Sub txtWages_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWages.KeyPress, txtAuto.KeyPress, txtBonus.KeyPress, txtChild.KeyPress, txtChild_sup.KeyPress, txtCredit.KeyPress, txtMort.KeyPress, txtOther.KeyPress, txtOther_debt.KeyPress, txtStudent.KeyPress
-        Dim dec_point As String = "."
         ' Only digits, '.' and Backspace get through. Any other key is swallowed.
         If Char.IsNumber(e.KeyChar) = False And e.KeyChar <> "." And e.KeyChar <> Microsoft.VisualBasic.ChrW(Keys.Back) Then
-            If e.KeyChar = CChar(dec_point) Then
+            If e.KeyChar = "." Then
                 e.Handled = True
             Else
                 e.Handled = True
